@@ -305,6 +305,9 @@ Partial Public Class nhap
         ShowData(CurrentRow)
 
         thung.Visible = False
+        ' The grid lets go of the table, so that the form's reloads do not reach it; it binds
+        ' again when shown.
+        dluoi.DataSource = Nothing
 
     End Sub
 
@@ -358,9 +361,13 @@ Partial Public Class nhap
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
+        ' The grid lets go of the table while it reloads and binds again after: Mono's grid
+        ' fails when the table it shows is cleared under its current cell.
+        dluoi.DataSource = Nothing
         ds.Clear()
         adp = New OleDbDataAdapter(Me.msql, con)
         adp.Fill(ds, _bang)
+        Bshowdata_Click(sender, e)
         con.Close()
         cmd.Dispose()
         MsgBox("Một bản ghi đã được cập nhật!")
@@ -388,9 +395,11 @@ Partial Public Class nhap
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
+            dluoi.DataSource = Nothing
             ds.Clear()
             adp = New OleDbDataAdapter(Me.msql, con)
             adp.Fill(ds, _bang)
+            Bshowdata_Click(sender, e)
             adp.Dispose()
             con.Close()
             cmd.Dispose()
