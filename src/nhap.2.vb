@@ -167,7 +167,8 @@ Partial Public Class nhap
                 adp.Dispose()
                 con.Close()
                 ' Shows the last row of the reloaded table.
-                ShowData(ds.Tables(_bang).Rows.Count - 1)
+                CurrentRow = ds.Tables(_bang).Rows.Count - 1
+                ShowData(CurrentRow)
             Else
                 msql = "update " & _bang & " set dv=?"
                 cmd.Parameters.AddWithValue("?", dv.Text)
@@ -282,6 +283,7 @@ Partial Public Class nhap
             adp.Dispose()
             con.Close()
             ' After a delete, the first row is shown.
+            CurrentRow = 0
             ShowData(0)
 
         End If
