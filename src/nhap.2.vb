@@ -218,9 +218,9 @@ Partial Public Class nhap
             End If
             sodong = ds.Tables(_bang).Rows.Count
             For i As Integer = 0 To sodong - 1
-                ' A duplicate unit only gives a warning and does not cancel. Trailing spaces in
-                ' the stored value are ignored.
-                If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = dv.Text Then MsgBox("Đơn vị này đã nhập rồi!")
+                ' A unit that another record holds only gives a warning and does not cancel.
+                ' Trailing spaces in the stored value are ignored.
+                If RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString) = dv.Text And ds.Tables(_bang).Rows(i).Item("id").ToString <> tid.Text Then MsgBox("Đơn vị này đã nhập rồi!")
             Next
         End If
     End Sub
