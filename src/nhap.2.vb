@@ -227,6 +227,9 @@ Partial Public Class nhap
     Private Sub Bshowdata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bshowdata.Click
         ' The grid opens only while a stored record is shown.
         If ds.Tables(_bang).Rows.Count > 0 And tid.Text <> Nothing Then
+            ' The grid is shown before it binds: Mono's grid binds anew when it first shows,
+            ' and the column settings below would be lost.
+            thung.Visible = True
             dluoi.DataSource = ds.Tables(_bang)
             dluoi.Columns(0).Frozen = True
             ' The id column is read-only because it keys the update and delete statements.
@@ -234,7 +237,6 @@ Partial Public Class nhap
             dluoi.Columns(_sltruong + 1).DefaultCellStyle.BackColor = Color.AntiqueWhite
             dluoi.Columns(0).DefaultCellStyle.BackColor = Color.AntiqueWhite
             dluoi.ColumnHeadersDefaultCellStyle.BackColor = Color.AntiqueWhite
-            thung.Visible = True
             dluoi.Focus()
         Else
             MsgBox("Không có dữ liệu hoặc chưa ghi lại thông tin")
