@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Helpers: databases made from the shipped SQL, nhap started as the program starts it, and the
