@@ -1,10 +1,9 @@
 ' The form's record jobs, read back from the form and the database.
 Public Class banghi
-    Implements IDisposable
-    Private f As nhap = batdau("hd01", 5)
+    Inherits thunhap
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Dispose()
+    Public Sub New()
+        f = batdau("hd01", 5)
     End Sub
 
     <Fact>

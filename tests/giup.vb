@@ -84,3 +84,13 @@ Module giup
         cho()
     End Sub
 End Module
+
+' Each test class closes the form that its test started.
+Public MustInherit Class thunhap
+    Implements IDisposable
+    Protected f As nhap
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Dispose()
+    End Sub
+End Class

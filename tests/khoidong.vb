@@ -1,11 +1,6 @@
 ' The start and the unit check, through nhap as the program starts it.
 Public Class khoidong
-    Implements IDisposable
-    Private f As nhap
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Dispose()
-    End Sub
+    Inherits thunhap
 
     <Theory>
     <InlineData("hd01", 5, "Thống kê cấp huyện", "H01", "12")>

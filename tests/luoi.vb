@@ -1,10 +1,9 @@
 ' The grid of all records: show, filter, edit, delete and back to the form.
 Public Class luoi
-    Implements IDisposable
-    Private f As nhap = batdau("hd01", 5)
+    Inherits thunhap
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Dispose()
+    Public Sub New()
+        f = batdau("hd01", 5)
     End Sub
 
     ' The units of the rows that the grid shows, its new row left out.
