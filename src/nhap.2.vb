@@ -362,6 +362,7 @@ Partial Public Class nhap
             cmd.CommandText = msql
             cmd.Connection = con
             cmd.ExecuteNonQuery()
+            MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
@@ -374,7 +375,6 @@ Partial Public Class nhap
         Bshowdata_Click(sender, e)
         con.Close()
         cmd.Dispose()
-        MsgBox("Một bản ghi đã được cập nhật!")
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -396,6 +396,7 @@ Partial Public Class nhap
                 cmd = New OleDbCommand(msql, con)
                 cmd.Parameters.AddWithValue("?", idbiendoi)
                 cmd.ExecuteNonQuery()
+                MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
@@ -407,7 +408,6 @@ Partial Public Class nhap
             adp.Dispose()
             con.Close()
             cmd.Dispose()
-            MsgBox("Một bản ghi đã xóa!")
         End If
     End Sub
 

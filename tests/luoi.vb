@@ -56,6 +56,14 @@ Public Class luoi
         Assert.Equal({"Một bản ghi đã được cập nhật!"}, thongbao)
         Assert.Equal("H02|8|44|1|0|9|2", doc("select * from hd01 where id=2"))
         Assert.Equal("H02", donvi())
+        ' An emptied cell goes to the update as '', which a number field refuses: only the
+        ' failure is told.
+        thongbao.Clear()
+        CType(f.dluoi.DataSource, DataTable).Select("id=2")(0)("d1") = DBNull.Value
+        chon(0, 2)
+        bam(f.Button2)
+        Assert.Equal({"Dữ liệu chưa hợp lệ!"}, thongbao)
+        Assert.Equal("H02|8|44|1|0|9|2", doc("select * from hd01 where id=2"))
         f.ldv.Text = ""
         bam(f.Button1)
 
@@ -69,8 +77,15 @@ Public Class luoi
 
         chon(0, 1)
         bam(f.Button3)
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, thongbao)
+        Assert.Equal({"Dữ liệu chưa hợp lệ!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, thongbao)
         Assert.Equal("H02,H03,H04", doc("select group_concat(dv) from hd01"))
+        Assert.Equal("H02,H03,H04", donvi())
+        ' A delete that the database refuses is told as a failure only.
+        doc("create trigger khoa before delete on hd01 begin select raise(abort, 'khoá'); end")
+        thongbao.Clear()
+        chon(0, 1)
+        bam(f.Button3)
+        Assert.Equal({"Dữ liệu chưa hợp lệ!"}, thongbao)
         Assert.Equal("H02,H03,H04", donvi())
 
         ' The form's own save reloads the table; the grid shows it when it opens again.
