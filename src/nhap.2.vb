@@ -157,7 +157,13 @@ Partial Public Class nhap
                 con.Open()
                 cmd.CommandText = msql
                 cmd.Connection = con
-                cmd.ExecuteNonQuery()
+                ' A failed write closes the connection too, so that the next one can open it.
+                Try
+                    cmd.ExecuteNonQuery()
+                Catch ex As Exception
+                    con.Close()
+                    Throw
+                End Try
                 cmd.Dispose()
                 ds.Dispose()
                 adp.Dispose()
@@ -183,7 +189,13 @@ Partial Public Class nhap
                 con.Open()
                 cmd.CommandText = msql
                 cmd.Connection = con
-                cmd.ExecuteNonQuery()
+                ' A failed write closes the connection too, so that the next one can open it.
+                Try
+                    cmd.ExecuteNonQuery()
+                Catch ex As Exception
+                    con.Close()
+                    Throw
+                End Try
                 cmd.Dispose()
                 ds.Dispose()
                 adp.Dispose()
@@ -274,7 +286,12 @@ Partial Public Class nhap
             con.Open()
             cmd = New OleDbCommand(msql, con)
             cmd.Parameters.AddWithValue("?", tid.Text)
-            cmd.ExecuteNonQuery()
+            Try
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                con.Close()
+                Throw
+            End Try
             cmd.Dispose()
             ds.Dispose()
             adp.Dispose()

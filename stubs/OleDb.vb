@@ -16,6 +16,8 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Open()
+            ' As with OleDb, a connection that is open already cannot be opened again.
+            If sqlite IsNot Nothing AndAlso sqlite.State = ConnectionState.Open Then Throw New InvalidOperationException("The connection is already open.")
             Dim chuoi As New Common.DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
             sqlite = New SqliteConnection("Data Source=" & chuoi("Data Source").ToString & ";FailIfMissing=True")
             sqlite.Open()

@@ -33,6 +33,11 @@ Public Class banghi
         ' Ghi with no unit writes nothing.
         bam(f.Bghi)
         Assert.Equal("3", doc("select count(*) from hd01"))
+        ' A save that the database refuses, of a text pasted into a number field, fails and
+        ' leaves the connection closed for the next save.
+        f.dv.Text = "H04"
+        f.TextBox1.Text = "5a"
+        Assert.ThrowsAny(Of Exception)(Sub() bam(f.Bghi))
 
         f.dv.Text = "H04"
         f.TextBox1.Text = "5"
@@ -74,6 +79,12 @@ Public Class banghi
         Assert.Equal("H01", f.dv.Text)
         bam(f.Forward)
         Assert.Equal("H03", f.dv.Text)
+        ' The same for a delete that the database refuses.
+        doc("create trigger khoa before delete on hd01 begin select raise(abort, 'khoá'); end")
+        Assert.ThrowsAny(Of Exception)(Sub() bam(f.Bxoa))
+        f.TextBox1.Text = "1"
+        bam(f.Bghi)
+        Assert.Equal("H03|1|11|2|6|4|3", doc("select * from hd01 where id=3"))
     End Sub
 
     <Fact>
