@@ -432,8 +432,8 @@ Partial Public Class nhap
         Dim s As String
         s = " true "
         ' " true " shows every row. Otherwise only rows whose dv equals the text exactly are
-        ' shown.
-        If ldv.Text <> Nothing Then s = " dv='" & ldv.Text & "'"
+        ' shown; a ' in the text is doubled, as the filter's quoting wants.
+        If ldv.Text <> Nothing Then s = " dv='" & ldv.Text.Replace("'", "''") & "'"
         ds.Tables(_bang).DefaultView.RowFilter = s
         dluoi.Refresh()
     End Sub
