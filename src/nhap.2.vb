@@ -434,7 +434,11 @@ Partial Public Class nhap
         ' " true " shows every row. Otherwise only rows whose dv equals the text exactly are
         ' shown; a ' in the text is doubled, as the filter's quoting wants.
         If ldv.Text <> Nothing Then s = " dv='" & ldv.Text.Replace("'", "''") & "'"
+        ' Mono's grid shows no row any more once a filter has left none, unless its new row is
+        ' taken away while the filter changes.
+        dluoi.AllowUserToAddRows = False
         ds.Tables(_bang).DefaultView.RowFilter = s
+        dluoi.AllowUserToAddRows = True
         dluoi.Refresh()
     End Sub
 End Class

@@ -31,6 +31,10 @@ Public Class luoi
         f.ldv.Text = "H02"
         bam(f.Button1)
         Assert.Equal("H02", donvi())
+        ' A unit with no record leaves no row; clearing the filter brings all rows back.
+        f.ldv.Text = "H09"
+        bam(f.Button1)
+        Assert.Equal("", donvi())
         f.ldv.Text = ""
         bam(f.Button1)
         Assert.Equal("H01,H02,H03", donvi())
