@@ -309,12 +309,12 @@ Partial Public Class nhap
     End Sub
 
     Private Sub bthungt_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles bthungt.Click
-        Dim dv As DataGridViewRow
+        Dim dong As DataGridViewRow
         Dim sodong As Integer
         Dim idbiendoi As String
 
-        dv = dluoi.Rows(dluoi.CurrentRow.Index)
-        idbiendoi = dv.Cells(_sltruong + 1).Value.ToString
+        dong = dluoi.Rows(dluoi.CurrentRow.Index)
+        idbiendoi = dong.Cells(_sltruong + 1).Value.ToString
 
         sodong = ds.Tables(_bang).Rows.Count
         For i As Integer = 0 To sodong - 1
@@ -335,22 +335,22 @@ Partial Public Class nhap
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim cmd As New OleDbCommand
         Dim adp As New OleDbDataAdapter
-        Dim dv As DataGridViewRow
-        dv = dluoi.Rows(dluoi.CurrentRow.Index)
+        Dim dong As DataGridViewRow
+        dong = dluoi.Rows(dluoi.CurrentRow.Index)
         ' A new connection replaces the shared con, and later reloads use it.
         con = New OleDbConnection(_fdata)
         Dim msql As String
 
         con.Open()
         Dim id As String
-        id = dv.Cells(_sltruong + 1).Value.ToString
+        id = dong.Cells(_sltruong + 1).Value.ToString
         ' A grid row with no id has not been stored yet, so it is inserted rather than updated.
         If id <> Nothing Then
             msql = "update " & _bang & " set dv=?"
-            cmd.Parameters.AddWithValue("?", dv.Cells(0).Value.ToString)
+            cmd.Parameters.AddWithValue("?", dong.Cells(0).Value.ToString)
             For i As Integer = 1 To _sltruong
                 msql &= ",D" & i.ToString & "=?"
-                cmd.Parameters.AddWithValue("?", dv.Cells(i).Value.ToString)
+                cmd.Parameters.AddWithValue("?", dong.Cells(i).Value.ToString)
             Next
             msql &= " where id = ?"
             cmd.Parameters.AddWithValue("?", id)
@@ -360,14 +360,14 @@ Partial Public Class nhap
                 msql &= ",D" & i.ToString
             Next
             msql &= ") values (?"
-            cmd.Parameters.AddWithValue("?", dv.Cells(0).Value.ToString)
+            cmd.Parameters.AddWithValue("?", dong.Cells(0).Value.ToString)
             For i As Integer = 1 To _sltruong
                 ' Empty cells are stored as "0" on insert only. The update branch passes cell
                 ' values unchanged.
-                If dv.Cells(i).Value.ToString = Nothing Then
+                If dong.Cells(i).Value.ToString = Nothing Then
                     id = "0"
                 Else
-                    id = dv.Cells(i).Value.ToString
+                    id = dong.Cells(i).Value.ToString
                 End If
                 msql &= ",?"
                 cmd.Parameters.AddWithValue("?", id)
@@ -398,13 +398,13 @@ Partial Public Class nhap
 
         Dim cmd As New OleDbCommand
         Dim adp As New OleDbDataAdapter
-        Dim dv As DataGridViewRow
+        Dim dong As DataGridViewRow
         Dim idbiendoi As String
         Dim msql As String
 
-        dv = dluoi.Rows(dluoi.CurrentRow.Index)
+        dong = dluoi.Rows(dluoi.CurrentRow.Index)
 
-        idbiendoi = dv.Cells(_sltruong + 1).Value.ToString
+        idbiendoi = dong.Cells(_sltruong + 1).Value.ToString
         If idbiendoi <> Nothing Then
             con = New OleDbConnection(_fdata)
             con.Open()
