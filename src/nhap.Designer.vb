@@ -167,12 +167,12 @@ Partial Class nhap
         Me.First = New System.Windows.Forms.Button()
         Me.Bshowdata = New System.Windows.Forms.Button()
         Me.thung = New System.Windows.Forms.Panel()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Bxoadong = New System.Windows.Forms.Button()
+        Me.Bghilai = New System.Windows.Forms.Button()
         Me.tid = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Bloc = New System.Windows.Forms.Button()
         Me.ldv = New System.Windows.Forms.TextBox()
-        Me.Label75 = New System.Windows.Forms.Label()
+        Me.lmadv = New System.Windows.Forms.Label()
         Me.bthungt = New System.Windows.Forms.Button()
         Me.dluoi = New System.Windows.Forms.DataGridView()
         Me.thung.SuspendLayout()
@@ -1558,12 +1558,12 @@ Partial Class nhap
         Me.thung.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.thung.Controls.Add(Me.Button3)
-        Me.thung.Controls.Add(Me.Button2)
+        Me.thung.Controls.Add(Me.Bxoadong)
+        Me.thung.Controls.Add(Me.Bghilai)
         Me.thung.Controls.Add(Me.tid)
-        Me.thung.Controls.Add(Me.Button1)
+        Me.thung.Controls.Add(Me.Bloc)
         Me.thung.Controls.Add(Me.ldv)
-        Me.thung.Controls.Add(Me.Label75)
+        Me.thung.Controls.Add(Me.lmadv)
         Me.thung.Controls.Add(Me.bthungt)
         Me.thung.Controls.Add(Me.dluoi)
         Me.thung.Location = New System.Drawing.Point(10, 5)
@@ -1573,27 +1573,27 @@ Partial Class nhap
         Me.thung.TabIndex = 192
         Me.thung.Visible = False
         '
-        'Button3
+        'Bxoadong
         '
-        Me.Button3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button3.Location = New System.Drawing.Point(355, 474)
-        Me.Button3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(100, 28)
-        Me.Button3.TabIndex = 193
-        Me.Button3.Text = "Xóa"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Bxoadong.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Bxoadong.Location = New System.Drawing.Point(355, 474)
+        Me.Bxoadong.Margin = New System.Windows.Forms.Padding(4)
+        Me.Bxoadong.Name = "Bxoadong"
+        Me.Bxoadong.Size = New System.Drawing.Size(100, 28)
+        Me.Bxoadong.TabIndex = 193
+        Me.Bxoadong.Text = "Xóa"
+        Me.Bxoadong.UseVisualStyleBackColor = True
         '
-        'Button2
+        'Bghilai
         '
-        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button2.Location = New System.Drawing.Point(536, 475)
-        Me.Button2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(100, 28)
-        Me.Button2.TabIndex = 192
-        Me.Button2.Text = "Ghi lại"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Bghilai.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Bghilai.Location = New System.Drawing.Point(536, 475)
+        Me.Bghilai.Margin = New System.Windows.Forms.Padding(4)
+        Me.Bghilai.Name = "Bghilai"
+        Me.Bghilai.Size = New System.Drawing.Size(100, 28)
+        Me.Bghilai.TabIndex = 192
+        Me.Bghilai.Text = "Ghi lại"
+        Me.Bghilai.UseVisualStyleBackColor = True
         '
         'tid
         '
@@ -1604,16 +1604,16 @@ Partial Class nhap
         Me.tid.TabIndex = 191
         Me.tid.Visible = False
         '
-        'Button1
+        'Bloc
         '
-        Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button1.Location = New System.Drawing.Point(200, 478)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(76, 28)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "Lọc"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Bloc.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Bloc.Location = New System.Drawing.Point(200, 478)
+        Me.Bloc.Margin = New System.Windows.Forms.Padding(4)
+        Me.Bloc.Name = "Bloc"
+        Me.Bloc.Size = New System.Drawing.Size(76, 28)
+        Me.Bloc.TabIndex = 6
+        Me.Bloc.Text = "Lọc"
+        Me.Bloc.UseVisualStyleBackColor = True
         '
         'ldv
         '
@@ -1624,16 +1624,16 @@ Partial Class nhap
         Me.ldv.Size = New System.Drawing.Size(81, 22)
         Me.ldv.TabIndex = 3
         '
-        'Label75
+        'lmadv
         '
-        Me.Label75.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Label75.AutoSize = True
-        Me.Label75.Location = New System.Drawing.Point(8, 481)
-        Me.Label75.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(69, 17)
-        Me.Label75.TabIndex = 2
-        Me.Label75.Text = "Mã đơn vị"
+        Me.lmadv.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lmadv.AutoSize = True
+        Me.lmadv.Location = New System.Drawing.Point(8, 481)
+        Me.lmadv.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.lmadv.Name = "lmadv"
+        Me.lmadv.Size = New System.Drawing.Size(69, 17)
+        Me.lmadv.TabIndex = 2
+        Me.lmadv.Text = "Mã đơn vị"
         '
         'bthungt
         '

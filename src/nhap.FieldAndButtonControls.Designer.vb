@@ -78,6 +78,6 @@ Partial Class nhap
     Friend WithEvents First As System.Windows.Forms.Button
     Friend WithEvents Bshowdata As System.Windows.Forms.Button
     Friend WithEvents thung As System.Windows.Forms.Panel
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Bxoadong As System.Windows.Forms.Button
+    Friend WithEvents Bghilai As System.Windows.Forms.Button
 End Class

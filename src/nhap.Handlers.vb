@@ -332,7 +332,7 @@ Partial Public Class nhap
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Bghilai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bghilai.Click
         Dim cmd As New OleDbCommand
         Dim adp As New OleDbDataAdapter
         Dim dong As DataGridViewRow
@@ -394,7 +394,7 @@ Partial Public Class nhap
         cmd.Dispose()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Bxoadong_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bxoadong.Click
 
         Dim cmd As New OleDbCommand
         Dim adp As New OleDbDataAdapter
@@ -428,7 +428,7 @@ Partial Public Class nhap
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Bloc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bloc.Click
         Dim s As String
         s = " true "
         ' " true " shows every row. Otherwise only rows whose dv equals the text exactly are

@@ -35,9 +35,9 @@ Partial Public Class nhap
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents tid As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Bloc As System.Windows.Forms.Button
     Friend WithEvents ldv As System.Windows.Forms.TextBox
-    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents lmadv As System.Windows.Forms.Label
     Friend WithEvents bthungt As System.Windows.Forms.Button
     Friend WithEvents dluoi As System.Windows.Forms.DataGridView
 

@@ -29,14 +29,14 @@ Public Class luoi
         Assert.Equal("H01,H02,H03", donvi())
         Assert.True(f.dluoi.Columns(6).ReadOnly)
         f.ldv.Text = "H02"
-        bam(f.Button1)
+        bam(f.Bloc)
         Assert.Equal("H02", donvi())
         ' A unit with no record leaves no row; clearing the filter brings all rows back.
         f.ldv.Text = "H09"
-        bam(f.Button1)
+        bam(f.Bloc)
         Assert.Equal("", donvi())
         f.ldv.Text = ""
-        bam(f.Button1)
+        bam(f.Bloc)
         Assert.Equal("H01,H02,H03", donvi())
 
         chon(2, 1)
@@ -52,11 +52,11 @@ Public Class luoi
     Sub ghi_lai_va_xoa_dong()
         bam(f.Bshowdata)
         f.ldv.Text = "H02"
-        bam(f.Button1)
+        bam(f.Bloc)
         chon(0, 2)
         f.dluoi.BeginEdit(True)
         f.dluoi.EditingControl.Text = "44"
-        bam(f.Button2)
+        bam(f.Bghilai)
         Assert.Equal({"Một bản ghi đã được cập nhật!"}, thongbao)
         Assert.Equal("H02|8|44|1|0|9|2", doc("select * from hd01 where id=2"))
         Assert.Equal("H02", donvi())
@@ -65,22 +65,22 @@ Public Class luoi
         thongbao.Clear()
         CType(f.dluoi.DataSource, DataTable).Select("id=2")(0)("d1") = DBNull.Value
         chon(0, 2)
-        bam(f.Button2)
+        bam(f.Bghilai)
         Assert.Equal({"Dữ liệu chưa hợp lệ!"}, thongbao)
         Assert.Equal("H02|8|44|1|0|9|2", doc("select * from hd01 where id=2"))
         f.ldv.Text = ""
-        bam(f.Button1)
+        bam(f.Bloc)
 
         ' A row with no id is inserted, its empty cells as 0. The row is put in through the
         ' grid's table: typing into the grid's new row fails inside Mono's DataGridView.
         CType(f.dluoi.DataSource, DataTable).Rows.Add("H04", 7)
         chon(3, 0)
-        bam(f.Button2)
+        bam(f.Bghilai)
         Assert.Equal("H04|7|0|0|0|0|4", doc("select * from hd01 where dv='H04'"))
         Assert.Equal("H01,H02,H03,H04", donvi())
 
         chon(0, 1)
-        bam(f.Button3)
+        bam(f.Bxoadong)
         Assert.Equal({"Dữ liệu chưa hợp lệ!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, thongbao)
         Assert.Equal("H02,H03,H04", doc("select group_concat(dv) from hd01"))
         Assert.Equal("H02,H03,H04", donvi())
@@ -88,7 +88,7 @@ Public Class luoi
         doc("create trigger khoa before delete on hd01 begin select raise(abort, 'khoá'); end")
         thongbao.Clear()
         chon(0, 1)
-        bam(f.Button3)
+        bam(f.Bxoadong)
         Assert.Equal({"Dữ liệu chưa hợp lệ!"}, thongbao)
         Assert.Equal("H02,H03,H04", donvi())
 
