@@ -303,7 +303,7 @@ Partial Public Class nhap
             con.Close()
             ' After a delete, the first row is shown.
             CurrentRow = 0
-            ShowData(0)
+            ShowData(CurrentRow)
 
         End If
     End Sub
